@@ -59,10 +59,10 @@ Public Class mnd
         If value Is Nothing Then value = ""
         ' Backslashes before a quote are doubled and the quote escaped, so the receiving program
         ' reads a literal quote. For example a\"b becomes a\\\"b.
-        Dim escaped As String = Text.RegularExpressions.Regex.Replace(value, "(\\*)""", "$1$1\""")
+        Dim escaped As String = System.Text.RegularExpressions.Regex.Replace(value, "(\\*)""", "$1$1\""")
         ' Trailing backslashes are doubled so they don't escape the closing quote. For example
         ' \\srv\share\ becomes "\\srv\share\\".
-        escaped = Text.RegularExpressions.Regex.Replace(escaped, "(\\+)$", "$1$1")
+        escaped = System.Text.RegularExpressions.Regex.Replace(escaped, "(\\+)$", "$1$1")
         Return """" & escaped & """"
     End Function
 

@@ -1,0 +1,88 @@
+Imports System.Management
+
+Public Class TaskManagerTests
+    Inherits WindowTest
+
+    ''' <summary>Starts sleep under a name of its own, so the test can find it by that name.</summary>
+    Private Shared Function StartSleeper(name As String) As Process
+        Dim program As String = IO.Path.Combine(Environment.CurrentDirectory, name)
+        IO.File.Copy("/bin/sleep", program)
+        Return Process.Start(program, "60")
+    End Function
+
+    ''' <summary>
+    ''' Opens the task manager with its CPU speed thread swapped for one that ends at once: under Mono
+    ''' GetObject always throws and that thread would loop for ever.
+    ''' </summary>
+    Private Shared Function OpenTaskManager() As taskzlistv3
+        Dim tm As New taskzlistv3
+        GetType(taskzlistv3).GetField("thread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(tm, New Threading.Thread(Sub() Return))
+        tm.Show()
+        Return tm
+    End Function
+
+    Private Shared Function Names(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList
+    End Function
+
+    <Fact>
+    Sub EndProcessEndsAProcessByIdAndByName()
+        Dim byId As Process = Process.Start("sleep", "60")
+        Dim chooser As New taskzchooseact With {.Tag = byId.Id.ToString}
+        chooser.Show()
+        chooser.Button1.PerformClick()
+        Assert.True(byId.WaitForExit(5000))
+
+        Dim byName As Process = StartSleeper("cguisleeper")
+        chooser = New taskzchooseact With {.Tag = "cguisleeper"}
+        chooser.Show()
+        chooser.Button1.PerformClick()
+        Assert.True(byName.WaitForExit(5000))
+    End Sub
+
+    <Fact>
+    Sub ListsProcessesHidingSystemOnesFromUserProcessesAndShowsProcessorAndMemory()
+        My.Computer.FileSystem.WriteAllText("c:\cgui\CGSYSPROC.gui", My.Resources.CGSYSPROC, False)
+        Dim system As Process = StartSleeper("svchost")
+        Dim user As Process = StartSleeper("cguisleeper")
+        Try
+            Dim tm As taskzlistv3 = OpenTaskManager()
+            Assert.Contains("svchost", Names(tm.DataGridView1))
+            Assert.Contains("cguisleeper", Names(tm.DataGridView1))
+            Assert.DoesNotContain("svchost", Names(tm.UoProc))
+            Assert.Contains("cguisleeper", Names(tm.UoProc))
+
+            Dim cpu As ManagementBaseObject = New ManagementObjectSearcher("SELECT * FROM Win32_Processor").Get()(0)
+            Assert.Equal(cpu("name"), tm.identifiedCPU.Text)
+            Assert.Equal("Cores per Processor: " & cpu("NumberOfCores"), tm.Label11.Text)
+            Assert.Equal("Physical Processors: " & New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem").Get()(0)("NumberOfProcessors"), tm.Label10.Text)
+            Assert.Equal("Logical Cores: " & Environment.ProcessorCount, tm.Label14.Text)
+
+            WaitFor(Function() tm.freerambartext.Text <> "0/0MB")
+            Assert.Contains("/" & CInt(CInt(My.Computer.Info.TotalPhysicalMemory / 1024) / 1024) & "MB", tm.freerambartext.Text)
+        Finally
+            system.Kill()
+            user.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub WithoutTheSystemProcessFileUserProcessesAreLeftOut()
+        Dim tm As taskzlistv3 = OpenTaskManager()
+        Assert.DoesNotContain(tm.TabPage3, tm.TabControl1.TabPages.Cast(Of TabPage))
+    End Sub
+
+    <Fact>
+    Sub OptionsFileIsWrittenWithDefaultsAndItsOptionsAreApplied()
+        Dim tm As taskzlistv3 = OpenTaskManager()
+        Assert.Equal("AOT=false" & Environment.NewLine & "uXPm=false", My.Computer.FileSystem.ReadAllText("c:\cgui\inf\tasklistz.dll"))
+        Assert.False(tm.TopMost)
+        Assert.False(tm.UseXPmode)
+
+        My.Computer.FileSystem.WriteAllText("c:\cgui\inf\tasklistz.dll", "AOT=true" & Environment.NewLine & "uXPm=true", False)
+        tm = OpenTaskManager()
+        Assert.True(tm.TopMost)
+        Assert.True(tm.UseXPmode)
+        Assert.True(tm.XPModeForceUpdateMemoryToolStripMenuItem.Checked)
+    End Sub
+End Class

@@ -1,0 +1,104 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Drives the program's windows from a test as a user would.</summary>
+Module Ui
+    ''' <summary>Windows always has the Run keys; Mono's registry has them once their folders exist.</summary>
+    Sub CreateRunKeys()
+        For Each root In {IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".mono/registry/CurrentUser"), "/etc/mono/registry/LocalMachine"}
+            IO.Directory.CreateDirectory(root & "/software/microsoft/windows/currentversion/run")
+        Next
+    End Sub
+
+    ''' <summary>Runs the message loop until done holds; fails after the given seconds.</summary>
+    Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim timeout As Date = Date.Now.AddSeconds(seconds)
+        While Not done()
+            If Date.Now > timeout Then Throw New TimeoutException()
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>The newest open window of the type.</summary>
+    Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).LastOrDefault
+    End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a label or picture.</summary>
+    Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The arguments that My.Application.CommandLineArgs gives the program.</summary>
+    Sub SetCommandLine(ParamArray args As String())
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).
+            SetValue(My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
+    End Sub
+End Module
+
+''' <summary>
+''' A test in a new working folder, where the program's c:\cgui files land, that closes the windows
+''' it left open: Form1 only hides, since closing it ends the program.
+''' </summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "cgui-test-" & Guid.NewGuid.ToString("N"))
+
+    Sub New()
+        IO.Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If TypeOf f Is Form1 Then f.Hide() Else f.Close()
+        Next
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        IO.Directory.Delete(folder, True)
+    End Sub
+End Class
+
+''' <summary>
+''' Answers each modal window that opens while the test waits: a message box with the given
+''' result, keeping its text; any other dialog through the handler, once.
+''' </summary>
+Class Dialogs
+    Implements IDisposable
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+    Private ReadOnly answer As DialogResult
+    Private ReadOnly handler As Action(Of Form)
+
+    Sub New(answer As DialogResult, Optional handler As Action(Of Form) = Nothing)
+        Me.answer = answer
+        Me.handler = handler
+        timer.Start()
+    End Sub
+
+    Private Sub Tick() Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Name = "MessageBoxForm" Then
+                If seen.Add(f) Then Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = answer
+            ElseIf f.Modal AndAlso handler IsNot Nothing AndAlso seen.Add(f) Then
+                ' Later, from the dialog's own loop, so that a message box it opens is answered too.
+                f.BeginInvoke(handler, f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Also disposes the dialogs, which the program leaves to the finalizer: under Mono that thread
+    ''' crashes on a dialog whose owner window is gone.
+    ''' </summary>
+    Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+        For Each f As Form In seen
+            f.Dispose()
+        Next
+    End Sub
+End Class
