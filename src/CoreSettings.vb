@@ -146,7 +146,7 @@ Partial Public Class CoreSettings
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             ' Process.Start returns without waiting, so the catch only sees failures to start
             ' ipconfig, not a failed flush.
@@ -157,5 +157,106 @@ Partial Public Class CoreSettings
 
     End Sub
 
+    ''' <summary>
+    ''' Release IP, Renew IP and Register DNS start ipconfig as Button4_Click does, each with the
+    ''' switch in its Tag.
+    ''' </summary>
+    Private Sub IPConfigButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button22.Click, Button23.Click
+        Try
+            Process.Start("ipconfig", sender.Tag)
+        Catch ex As Exception
+            MsgBox(ex.Message.ToString)
+        End Try
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        NetAdapters.Show()
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        mnd.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Ping throws for an empty or unknown address, which counts as no reply.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Dim replied As Boolean = False
+        Try
+            replied = My.Computer.Network.Ping(TextBox5.Text)
+        Catch ex As Exception
+
+        End Try
+        If replied Then
+            Label13.Text = "Reply from " & TextBox5.Text
+        Else
+            Label13.Text = "No reply from " & TextBox5.Text
+        End If
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        taskzlistv3.Show()
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        fmgrAppL.Show()
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        ' With no file, OpenWithCGUI opens as the association editor.
+        OpenWithCGUI.Show()
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        CSv2.Show()
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        ' The default instance, which Setupz2 and setupz3 reach.
+        Setupz1.Show()
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        ' The default instance, which FTS2 closes.
+        FTS1.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Fills in this PC's maker, model and specifications, when the tab or its invitation is clicked.
+    ''' </summary>
+    Private Sub ShowPCSpecs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label14.Click, TabPage5.Click
+        For Each info As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_ComputerSystem").Get
+            pctype.Text = info("Manufacturer").ToString & " " & info("Model").ToString
+        Next
+        Dim processor As String = Nothing
+        For Each info As ManagementBaseObject In New ManagementObjectSearcher("SELECT * FROM Win32_Processor").Get
+            processor = info("name").ToString
+        Next
+        PCSpecs.Text = "Computer name: " & My.Computer.Name & Environment.NewLine &
+            "Operating system: " & My.Computer.Info.OSFullName & Environment.NewLine &
+            "Processor: " & processor & Environment.NewLine &
+            "Logical processors: " & Environment.ProcessorCount & Environment.NewLine &
+            "Physical memory: " & Math.Round(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024) & " MB"
+    End Sub
+
+    Private Sub PCSpecs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PCSpecs.Click
+        ' Ready to copy.
+        PCSpecs.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Log Off, Restart and Shut Down start shutdown with the switches in their Tag, only once the
+    ''' user answers Yes.
+    ''' </summary>
+    Private Sub PowerButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click, Button30.Click, Button31.Click
+        Dim presult As Integer = MsgBox("Are you sure you want to " & sender.Text.ToLower & "?", MsgBoxStyle.YesNo, sender.Text)
+        If presult = DialogResult.Yes Then
+            Try
+                Process.Start("shutdown", sender.Tag)
+            Catch ex As Exception
+                MsgBox(ex.Message.ToString)
+            End Try
+        End If
+    End Sub
 
 End Class

@@ -10,17 +10,6 @@ Public Class TaskManagerTests
         Return Process.Start(program, "60")
     End Function
 
-    ''' <summary>
-    ''' Opens the task manager with its CPU speed thread swapped for one that ends at once: under Mono
-    ''' GetObject always throws and that thread would loop for ever.
-    ''' </summary>
-    Private Shared Function OpenTaskManager() As taskzlistv3
-        Dim tm As New taskzlistv3
-        GetType(taskzlistv3).GetField("thread", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(tm, New Threading.Thread(Sub() Return))
-        tm.Show()
-        Return tm
-    End Function
-
     Private Shared Function Names(grid As DataGridView) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList
     End Function
@@ -46,7 +35,8 @@ Public Class TaskManagerTests
         Dim system As Process = StartSleeper("svchost")
         Dim user As Process = StartSleeper("cguisleeper")
         Try
-            Dim tm As taskzlistv3 = OpenTaskManager()
+            Dim tm As taskzlistv3 = WithoutSpeedThread(New taskzlistv3)
+            tm.Show()
             Assert.Contains("svchost", Names(tm.DataGridView1))
             Assert.Contains("cguisleeper", Names(tm.DataGridView1))
             Assert.DoesNotContain("svchost", Names(tm.UoProc))
@@ -68,19 +58,22 @@ Public Class TaskManagerTests
 
     <Fact>
     Sub WithoutTheSystemProcessFileUserProcessesAreLeftOut()
-        Dim tm As taskzlistv3 = OpenTaskManager()
+        Dim tm As taskzlistv3 = WithoutSpeedThread(New taskzlistv3)
+        tm.Show()
         Assert.DoesNotContain(tm.TabPage3, tm.TabControl1.TabPages.Cast(Of TabPage))
     End Sub
 
     <Fact>
     Sub OptionsFileIsWrittenWithDefaultsAndItsOptionsAreApplied()
-        Dim tm As taskzlistv3 = OpenTaskManager()
+        Dim tm As taskzlistv3 = WithoutSpeedThread(New taskzlistv3)
+        tm.Show()
         Assert.Equal("AOT=false" & Environment.NewLine & "uXPm=false", My.Computer.FileSystem.ReadAllText("c:\cgui\inf\tasklistz.dll"))
         Assert.False(tm.TopMost)
         Assert.False(tm.UseXPmode)
 
         My.Computer.FileSystem.WriteAllText("c:\cgui\inf\tasklistz.dll", "AOT=true" & Environment.NewLine & "uXPm=true", False)
-        tm = OpenTaskManager()
+        tm = WithoutSpeedThread(New taskzlistv3)
+        tm.Show()
         Assert.True(tm.TopMost)
         Assert.True(tm.UseXPmode)
         Assert.True(tm.XPModeForceUpdateMemoryToolStripMenuItem.Checked)

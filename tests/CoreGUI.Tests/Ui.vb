@@ -31,6 +31,15 @@ Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' The task manager with its CPU speed thread swapped for one that ends at once: under Mono
+    ''' GetObject always throws and that thread would loop for ever.
+    ''' </summary>
+    Function WithoutSpeedThread(tm As taskzlistv3) As taskzlistv3
+        GetType(taskzlistv3).GetField("thread", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(tm, New Threading.Thread(Sub() Return))
+        Return tm
+    End Function
+
     ''' <summary>The arguments that My.Application.CommandLineArgs gives the program.</summary>
     Sub SetCommandLine(ParamArray args As String())
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).
