@@ -88,12 +88,28 @@ Public Class CoreSettingsTests
     End Sub
 
     <Fact>
-    Sub PowerButtonStartsNothingWhenTheAnswerIsNo()
+    Sub NetworkButtonsStartIpconfigWithTheirSwitch()
+        Dim cs As CoreSettings = OpenCoreSettings()
+        cs.TabControl1.SelectedTab = cs.TabPage11
+        For Each b In {cs.Button4, cs.Button3, cs.Button22, cs.Button23}
+            b.PerformClick()
+        Next
+        WaitFor(Function() StartedPrograms().Length = 4)
+        Assert.Equal({"ipconfig /flushdns", "ipconfig /registerdns", "ipconfig /release", "ipconfig /renew"}, StartedPrograms())
+    End Sub
+
+    <Fact>
+    Sub PowerButtonStartsShutdownOnlyWhenTheAnswerIsYes()
         Dim cs As CoreSettings = OpenCoreSettings()
         cs.TabControl1.SelectedTab = cs.TabPage5
         Using answers As New Dialogs(DialogResult.No)
-            cs.Button31.PerformClick()
-            Assert.Equal({"Are you sure you want to shut down?"}, answers.Messages)
+            cs.Button26.PerformClick()
+            Assert.Equal({"Are you sure you want to log off?"}, answers.Messages)
         End Using
+        Using answers As New Dialogs(DialogResult.Yes)
+            cs.Button30.PerformClick()
+        End Using
+        WaitFor(Function() StartedPrograms().Length > 0)
+        Assert.Equal({"shutdown /r /t 0"}, StartedPrograms())
     End Sub
 End Class

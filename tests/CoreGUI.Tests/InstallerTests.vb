@@ -3,10 +3,6 @@ Public Class InstallerTests
 
     Private Const Run As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
 
-    Sub New()
-        CreateRunKeys()
-    End Sub
-
     ''' <summary>Follows the wizard from Setupz1 to setupz4, choosing the install type on Setupz2.</summary>
     Private Shared Sub Install(forEveryone As Boolean)
         Using answers As New Dialogs(DialogResult.OK)

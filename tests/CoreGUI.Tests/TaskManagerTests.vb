@@ -15,17 +15,20 @@ Public Class TaskManagerTests
     End Function
 
     <Fact>
-    Sub EndProcessEndsAProcessByIdAndByName()
-        Dim byId As Process = Process.Start("sleep", "60")
-        Dim chooser As New taskzchooseact With {.Tag = byId.Id.ToString}
-        chooser.Show()
+    Sub DoubleClickedProcessIsEndedByIdOrByName()
+        Dim byId As Process = StartSleeper("cguisleeper1")
+        Dim byName As Process = StartSleeper("cguisleeper2")
+        Dim tm As taskzlistv3 = WithoutSpeedThread(New taskzlistv3)
+        tm.Show()
+        Dim rows As List(Of String) = Names(tm.DataGridView1)
+        DoubleClickCell(tm.DataGridView1, rows.IndexOf("cguisleeper1"), 1)
+        Dim chooser As taskzchooseact = Opened(Of taskzchooseact)()
+        Assert.Equal(byId.Id.ToString, chooser.Tag)
         chooser.Button1.PerformClick()
         Assert.True(byId.WaitForExit(5000))
 
-        Dim byName As Process = StartSleeper("cguisleeper")
-        chooser = New taskzchooseact With {.Tag = "cguisleeper"}
-        chooser.Show()
-        chooser.Button1.PerformClick()
+        DoubleClickCell(tm.DataGridView1, rows.IndexOf("cguisleeper2"), 0)
+        Opened(Of taskzchooseact).Button1.PerformClick()
         Assert.True(byName.WaitForExit(5000))
     End Sub
 

@@ -4,13 +4,6 @@ Imports System.Reflection
 
 ''' <summary>Drives the program's windows from a test as a user would.</summary>
 Module Ui
-    ''' <summary>Windows always has the Run keys; Mono's registry has them once their folders exist.</summary>
-    Sub CreateRunKeys()
-        For Each root In {IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".mono/registry/CurrentUser"), "/etc/mono/registry/LocalMachine"}
-            IO.Directory.CreateDirectory(root & "/software/microsoft/windows/currentversion/run")
-        Next
-    End Sub
-
     ''' <summary>Runs the message loop until done holds; fails after the given seconds.</summary>
     Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim timeout As Date = Date.Now.AddSeconds(seconds)
@@ -40,6 +33,23 @@ Module Ui
         Return tm
     End Function
 
+    ''' <summary>Double-clicks a cell, as the grid raises it: on the cell and on its content.</summary>
+    Sub DoubleClickCell(grid As DataGridView, row As Integer, column As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        For Each raise In {"OnCellDoubleClick", "OnCellContentDoubleClick"}
+            GetType(DataGridView).GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The programs that the stand-ins in stubs/bin say were started, a line each with their
+    ''' arguments, in sorted order, since they run side by side.
+    ''' </summary>
+    Function StartedPrograms() As String()
+        If Not IO.File.Exists("stand-ins.log") Then Return {}
+        Return IO.File.ReadAllLines("stand-ins.log").OrderBy(Function(line) line, StringComparer.Ordinal).ToArray
+    End Function
+
     ''' <summary>The arguments that My.Application.CommandLineArgs gives the program.</summary>
     Sub SetCommandLine(ParamArray args As String())
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).
@@ -53,6 +63,14 @@ End Module
 ''' </summary>
 Public MustInherit Class WindowTest
     Implements IDisposable
+
+    Shared Sub New()
+        ' No test may reach this machine's own ipconfig, net or shutdown: tests/run.sh puts the
+        ' stand-ins first on PATH.
+        If Not Environment.GetEnvironmentVariable("PATH").Split(":"c)(0).EndsWith("/stubs/bin") Then
+            Throw New InvalidOperationException("Run the tests with tests/run.sh, which puts the stand-ins in stubs/bin first on PATH.")
+        End If
+    End Sub
 
     Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "cgui-test-" & Guid.NewGuid.ToString("N"))
 

@@ -1,0 +1,13 @@
+# Sourced by start.sh and tests/run.sh with a port: gives Mono's registry the Run keys that Windows
+# always has, puts the stand-ins in bin/ first on PATH, and starts the download stand-in on
+# 127.0.0.1 at that port as the http_proxy; it stops when the sourcing shell exits.
+stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
+run=software/microsoft/windows/currentversion/run
+mkdir -p "$HOME/.mono/registry/CurrentUser/$run"
+mkdir -p "/etc/mono/registry/LocalMachine/$run" 2>/dev/null || echo "Run for every user needs root: /etc/mono/registry is not writable." >&2
+export PATH="$stubs/bin:$PATH"
+python3 "$stubs/download-server.py" "$1" &
+server=$!
+trap 'kill $server' EXIT
+export http_proxy="http://127.0.0.1:$1"
+until (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; do sleep 0.1; done

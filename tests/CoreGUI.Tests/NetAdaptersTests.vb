@@ -1,0 +1,24 @@
+Public Class NetAdaptersTests
+    Inherits WindowTest
+
+    <Fact>
+    Sub ListsTheLoopbackAdapterInTheOpacityOfSetup()
+        My.Computer.FileSystem.WriteAllText("c:\cgui\inf\f1ops.dll", (0.8).ToString, False)
+        Dim na As New NetAdapters
+        na.Show()
+        Assert.Equal(0.8, na.Opacity, 2)
+        Dim loopback As DataGridViewRow = na.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = "lo")
+        Assert.Equal("Virtual Loopback Adapter", loopback.Cells(2).Value)
+    End Sub
+
+    <Fact>
+    Sub NetworkToolsStartIpconfigWithTheirSwitch()
+        Dim na As New NetAdapters
+        na.Show()
+        For Each tool In {na.ToolStripMenuItem1, na.ToolStripMenuItem2, na.FlushDNSToolStripMenuItem, na.RegisterDNSToolStripMenuItem}
+            tool.PerformClick()
+        Next
+        WaitFor(Function() StartedPrograms().Length = 4)
+        Assert.Equal({"ipconfig /flushdns", "ipconfig /registerdns", "ipconfig /release", "ipconfig /renew"}, StartedPrograms())
+    End Sub
+End Class

@@ -1,0 +1,28 @@
+Public Class OpenWithTests
+    Inherits WindowTest
+
+    <Fact>
+    Sub DoubleClickingNotepadStartsItWithTheFileAndCloses()
+        Using answers As New Dialogs(DialogResult.OK)
+            Dim ow As New OpenWithCGUI With {.ApplicationType = "txt", .applicationpath = "notes.txt"}
+            ow.Show()
+            DoubleClickCell(ow.DataGridView1, 1, 0)
+            Assert.True(ow.IsDisposed)
+        End Using
+        WaitFor(Function() StartedPrograms().Length > 0)
+        Assert.Equal({"Notepad notes.txt"}, StartedPrograms())
+        Assert.True(My.Computer.FileSystem.DirectoryExists("c:\cgui\aps\txt"))
+    End Sub
+
+    <Fact>
+    Sub WithNoFileItSaysSoAndStartsNothing()
+        Using answers As New Dialogs(DialogResult.OK)
+            Dim ow As New OpenWithCGUI
+            ow.Show()
+            DoubleClickCell(ow.DataGridView1, 1, 0)
+            Assert.Equal("No application has tried to start.", answers.Messages.Last)
+        End Using
+        Assert.True(My.Computer.FileSystem.DirectoryExists("c:\cgui\aps\exe"))
+        Assert.Empty(StartedPrograms())
+    End Sub
+End Class
