@@ -43,7 +43,7 @@ Public Class NetAdapters
             Dim nics As NetworkInterface() = NetworkInterface.GetAllNetworkInterfaces()
             Debug.WriteLine("[NetAdapters] Getting network interfaces...")
             For Each netInterface As NetworkInterface In nics
-                Dim address As String
+                Dim address As String = Nothing
                 Debug.WriteLine("[NetAdapters] Detect NIC...")
                 ' Speed is in bits per second; the string and division rely on implicit
                 ' conversion, e.g. 100000000 becomes "100 Mbps" and 1500000 becomes "1.5 Mbps".
@@ -60,9 +60,6 @@ Public Class NetAdapters
                     nicspeed = "40.0 Gbps"
                 End If
                 Debug.WriteLine("[NetAdapters] Getting address...")
-                ' An interface with no unicast address throws here, which ends the whole refresh
-                ' in the Catch below with only the rows inserted so far.
-                address = netInterface.GetIPProperties.UnicastAddresses(0).Address.ToString
                 Debug.WriteLine("[NetAdapters] Gathering IP information...")
                 Dim ipc As UnicastIPAddressInformationCollection = netInterface.GetIPProperties.UnicastAddresses
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")
@@ -83,7 +80,9 @@ Public Class NetAdapters
                     End If
 skipparse:
                 Next
-                address = address.Replace("fe80::5efe:", Nothing)
+                ' An interface with no unicast address leaves address Nothing: its row gets an empty
+                ' address.
+                If address IsNot Nothing Then address = address.Replace("fe80::5efe:", Nothing)
                 ' Any text with a minus sign becomes 0 Mbps, including a negative speed and a tiny
                 ' one printed in exponent form, e.g. 1 bit/s gives "1E-06 Mbps".
                 If nicspeed.Contains("-") Then
@@ -145,6 +144,7 @@ skipparse:
             ' The message is appended after the crash form's existing text, with the window name
             ' as its tag.
             a.TextBox1.Text = a.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message.ToString
+            a.Show()
         End Try
     End Sub
 

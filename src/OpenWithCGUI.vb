@@ -47,9 +47,14 @@ Public Class OpenWithCGUI
             MsgBox("No application has tried to start.", vbOKOnly)
         Else
             Try
-                ' The selected cell names the program and the file is its argument; the form
-                ' closes only after a successful start.
-                Process.Start(DataGridView1.CurrentCell.Value.ToString, applicationpath)
+                ' The selected cell names the program and the file is its argument, but for the
+                ' default process starter, which starts the file itself; the form closes only after
+                ' a successful start.
+                If DataGridView1.CurrentCell.Value.ToString = "[Default] Process Starter" Then
+                    Process.Start(applicationpath)
+                Else
+                    Process.Start(DataGridView1.CurrentCell.Value.ToString, applicationpath)
+                End If
                 Me.Close()
             Catch ex As Exception
                 MsgBox("Failed to launch this application", MsgBoxStyle.Critical)

@@ -102,6 +102,7 @@ Public Class taskzlistv3
                 If opd.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
+                    AlwaysOnTopToolStripMenuItem.Checked = True
                 End If
 
                 Dim Line2 As Integer = 1 'the # of the line -1 (since arrays start at 0)

@@ -1,3 +1,5 @@
+Imports System.Net.NetworkInformation
+
 Public Class NetAdaptersTests
     Inherits WindowTest
 
@@ -9,6 +11,17 @@ Public Class NetAdaptersTests
         Assert.Equal(0.8, na.Opacity, 2)
         Dim loopback As DataGridViewRow = na.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = "lo")
         Assert.Equal("Virtual Loopback Adapter", loopback.Cells(2).Value)
+    End Sub
+
+    <Fact>
+    Sub EveryAdapterGetsItsRowAndOneWithoutAnAddressAnEmptyAddress()
+        Dim na As New NetAdapters
+        na.Show()
+        Dim rows As Dictionary(Of String, DataGridViewRow) = na.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToDictionary(Function(r) CStr(r.Cells(0).Value))
+        For Each nic As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces
+            Assert.True(rows.ContainsKey(nic.Name), nic.Name)
+            If nic.GetIPProperties.UnicastAddresses.Count = 0 Then Assert.Equal("", rows(nic.Name).Cells(5).FormattedValue)
+        Next
     End Sub
 
     <Fact>

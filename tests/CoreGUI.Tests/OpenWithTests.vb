@@ -15,6 +15,20 @@ Public Class OpenWithTests
     End Sub
 
     <Fact>
+    Sub DefaultProcessStarterStartsTheFileItself()
+        ' An executable file that says when it is started: a copy of the stand-ins' script.
+        IO.File.Copy(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0) & "/stand-in", "document")
+        Using answers As New Dialogs(DialogResult.OK)
+            Dim ow As New OpenWithCGUI With {.applicationpath = IO.Path.GetFullPath("document")}
+            ow.Show()
+            DoubleClickCell(ow.DataGridView1, 0, 0)
+            Assert.True(ow.IsDisposed)
+        End Using
+        WaitFor(Function() StartedPrograms().Length > 0)
+        Assert.Equal({"document "}, StartedPrograms())
+    End Sub
+
+    <Fact>
     Sub WithNoFileItSaysSoAndStartsNothing()
         Using answers As New Dialogs(DialogResult.OK)
             Dim ow As New OpenWithCGUI

@@ -72,12 +72,14 @@ Public Class TaskManagerTests
         tm.Show()
         Assert.Equal("AOT=false" & Environment.NewLine & "uXPm=false", My.Computer.FileSystem.ReadAllText("c:\cgui\inf\tasklistz.dll"))
         Assert.False(tm.TopMost)
+        Assert.False(tm.AlwaysOnTopToolStripMenuItem.Checked)
         Assert.False(tm.UseXPmode)
 
         My.Computer.FileSystem.WriteAllText("c:\cgui\inf\tasklistz.dll", "AOT=true" & Environment.NewLine & "uXPm=true", False)
         tm = WithoutSpeedThread(New taskzlistv3)
         tm.Show()
         Assert.True(tm.TopMost)
+        Assert.True(tm.AlwaysOnTopToolStripMenuItem.Checked)
         Assert.True(tm.UseXPmode)
         Assert.True(tm.XPModeForceUpdateMemoryToolStripMenuItem.Checked)
     End Sub
