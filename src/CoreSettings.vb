@@ -178,12 +178,12 @@ Partial Public Class CoreSettings
     End Sub
 
     ''' <summary>
-    ''' Ping throws for an empty or unknown address, which counts as no reply.
+    ''' An empty address gets no ping; Ping throws for an unknown address, which counts as no reply.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim replied As Boolean = False
         Try
-            replied = My.Computer.Network.Ping(TextBox5.Text)
+            If TextBox5.Text <> "" Then replied = My.Computer.Network.Ping(TextBox5.Text)
         Catch ex As Exception
 
         End Try

@@ -41,7 +41,7 @@ Public Class OpenWithCGUI
 
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentDoubleClick
+    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
 
         If applicationpath = Nothing Then
             MsgBox("No application has tried to start.", vbOKOnly)

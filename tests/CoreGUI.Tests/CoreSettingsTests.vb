@@ -71,6 +71,9 @@ Public Class CoreSettingsTests
         cs.TextBox5.Text = "no-such-host.invalid"
         cs.Button14.PerformClick()
         Assert.Equal("No reply from no-such-host.invalid", cs.Label13.Text)
+        cs.TextBox5.Text = ""
+        cs.Button14.PerformClick()
+        Assert.Equal("No reply from ", cs.Label13.Text)
     End Sub
 
     <Fact>

@@ -33,12 +33,10 @@ Module Ui
         Return tm
     End Function
 
-    ''' <summary>Double-clicks a cell, as the grid raises it: on the cell and on its content.</summary>
+    ''' <summary>Double-clicks a cell, as Mono's grid raises it: CellDoubleClick only, never CellContentDoubleClick.</summary>
     Sub DoubleClickCell(grid As DataGridView, row As Integer, column As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(column)
-        For Each raise In {"OnCellDoubleClick", "OnCellContentDoubleClick"}
-            GetType(DataGridView).GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
-        Next
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
     ''' <summary>
