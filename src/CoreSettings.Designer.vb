@@ -182,6 +182,7 @@ Partial Class CoreSettings
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(150, 35)
         Me.Button4.TabIndex = 0
+        Me.Button4.Tag = "/flushdns"
         Me.Button4.Text = "Flush DNS"
         Me.Button4.UseVisualStyleBackColor = True
         '

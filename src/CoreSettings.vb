@@ -146,27 +146,16 @@ Partial Public Class CoreSettings
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button3.Click, Button22.Click, Button23.Click
         Try
+            ' Flush DNS, Release IP, Renew IP and Register DNS each give their switch in the Tag.
             ' Process.Start returns without waiting, so the catch only sees failures to start
-            ' ipconfig, not a failed flush.
-            Process.Start("ipconfig", "/flushdns")
-        Catch ex As Exception
-            MsgBox(ex.Message.ToString)
-        End Try
-
-    End Sub
-
-    ''' <summary>
-    ''' Release IP, Renew IP and Register DNS start ipconfig as Button4_Click does, each with the
-    ''' switch in its Tag.
-    ''' </summary>
-    Private Sub IPConfigButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button22.Click, Button23.Click
-        Try
+            ' ipconfig, not a failed command.
             Process.Start("ipconfig", sender.Tag)
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try
+
     End Sub
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
