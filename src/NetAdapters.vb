@@ -63,24 +63,24 @@ Public Class NetAdapters
                 Debug.WriteLine("[NetAdapters] Gathering IP information...")
                 Dim ipc As UnicastIPAddressInformationCollection = netInterface.GetIPProperties.UnicastAddresses
                 Debug.WriteLine("[NetAdapters] Checking for IPv6 addresses...")
-                ' Each entry overwrites address, so the cell shows what the last unicast entry
-                ' leaves, not the first.
+                ' IPv6 entries are skipped, whatever their place in the list, and each other entry
+                ' overwrites address, so the cell shows the last IPv4 address, not the first.
                 For Each adr As UnicastIPAddressInformation In ipc
                     Debug.WriteLine("[NetAdapters] Checking adapter...")
-                    If adr.ToString.Contains(":") Then
-                        address = Nothing
-                    ElseIf adr.ToString.Contains("::") Then
-                        address = Nothing
-                    ElseIf adr.ToString.Contains("fe80") Then
-                        address = Nothing
-                    ElseIf adr.ToString.Contains("fe80::5efe:") Then
+                    If adr.Address.ToString.Contains(":") Then
+                        GoTo skipparse
+                    ElseIf adr.Address.ToString.Contains("::") Then
+                        GoTo skipparse
+                    ElseIf adr.Address.ToString.Contains("fe80") Then
+                        GoTo skipparse
+                    ElseIf adr.Address.ToString.Contains("fe80::5efe:") Then
                         GoTo skipparse
                     Else
                         address = adr.Address.ToString
                     End If
 skipparse:
                 Next
-                ' An interface with no unicast address leaves address Nothing: its row gets an empty
+                ' An interface with no IPv4 address leaves address Nothing: its row gets an empty
                 ' address.
                 If address IsNot Nothing Then address = address.Replace("fe80::5efe:", Nothing)
                 ' Any text with a minus sign becomes 0 Mbps, including a negative speed and a tiny

@@ -57,7 +57,8 @@ Public Class PackageInst
             packageDesc.Text = "Internet browser by Google" & Environment.NewLine & Environment.NewLine & ""
             PackageSize.Text = "Download Size: 60MB download + Installation."
         ElseIf Me.Tag = "cbIPfRDP" Then
-            InstallButton.Enabled = True
+            ' Shown only: Install has no download for this package.
+            InstallButton.Enabled = False
 
             PackageIcon.Image = My.Resources.CobsWall
             PackageNAme.Text = "Cob's block IP from RDP/FTP"
@@ -101,7 +102,8 @@ Public Class PackageInst
             End If
 
             Try
-                My.Computer.Network.DownloadFile("http://www.downloads.example/instadl/ai/ncli/InstNoIdea.exe", My.Computer.FileSystem.SpecialDirectories.Desktop & "\InstNoIdea.exe")
+                ' Over HTTPS, so that the installer that runs is the one the server sent.
+                My.Computer.Network.DownloadFile("https://www.downloads.example/instadl/ai/ncli/InstNoIdea.exe", My.Computer.FileSystem.SpecialDirectories.Desktop & "\InstNoIdea.exe")
 
 
                 If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Desktop & "\InstNoIdea.exe") Then
@@ -112,6 +114,7 @@ Public Class PackageInst
                         Me.Close()
 
                     Catch ex As Exception
+                        MsgBox(ex.Message.ToString)
                     End Try
                 Else
                     MsgBox("Download failed.", MsgBoxStyle.Critical)
@@ -136,6 +139,7 @@ Public Class PackageInst
             Try
                 My.Computer.Network.DownloadFile(uri, setupdl)
             Catch ex As Exception
+                MsgBox(ex.Message.ToString)
             End Try
             If My.Computer.FileSystem.FileExists(setupdl) Then
                 Try
@@ -165,6 +169,7 @@ Public Class PackageInst
             Try
                 My.Computer.Network.DownloadFile(uri, setupdl)
             Catch ex As Exception
+                MsgBox(ex.Message.ToString)
             End Try
             If My.Computer.FileSystem.FileExists(setupdl) Then
                 Try

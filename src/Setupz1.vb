@@ -34,7 +34,9 @@ Public Class Setupz1
                     ' Any failure, such as missing write access, ends here instead of crashing the
                     ' form.
                     Try
-                        My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+                        Using runkey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                            runkey.DeleteValue(Application.ProductName)
+                        End Using
                         MsgBox("Uninstallation successful. A reboot is required.")
                     Catch ex As Exception
                         MsgBox("Failed to remove. Try running as admin or verify that CoreGUI is actually installed.", MsgBoxStyle.Critical, "Uninstall Core-GUI")
@@ -42,7 +44,9 @@ Public Class Setupz1
                 End If
             Else
                 Try
-                    My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+                    Using runkey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                        runkey.DeleteValue(Application.ProductName)
+                    End Using
                     MsgBox("Uninstallation successful. A reboot is required.")
                 Catch ex As Exception
                     MsgBox("Failed to remove. Try running as admin or verify that CoreGUI is actually installed.", MsgBoxStyle.Critical, "Uninstall Core-GUI")

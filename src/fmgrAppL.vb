@@ -26,13 +26,13 @@ Public Class fmgrAppL
 
 
                 'reads each .AppL file in database folder
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles("c:\cgui\cspp")
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles("c:\cgui\cspp", FileIO.SearchOption.SearchTopLevelOnly, "*.AppL")
                     Dim lines As String = foundFile
                     ' GetFiles returns full paths, so this strips the folder prefix, e.g.
-                    ' "c:\cgui\cspp\Notepad.AppL" becomes "Notepad". Both Replace calls are
-                    ' case-sensitive.
+                    ' "c:\cgui\cspp\Notepad.AppL" becomes "Notepad". The folder Replace is
+                    ' case-sensitive, the extension one not, as Windows names.
                     lines = lines.Replace(InstDir, vbNullString)
-                    lines = lines.Replace(".AppL", vbNullString)
+                    lines = Replace(lines, ".AppL", vbNullString, Compare:=CompareMethod.Text)
 
 
                     'use the file name as ID and puts each into a datagridview line
@@ -74,7 +74,8 @@ Public Class fmgrAppL
             End Try
 
         Catch ex As Exception
-
+            ' The entry's file is missing or unreadable, or the cell is empty.
+            MsgBox("Unable to start the application.")
         End Try
     End Sub
 

@@ -44,14 +44,17 @@ Public Class setupz3
     End Sub
     Public Sub instJustMe()
         curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [JM] Copying installation files...")
-        copyfiles()
-        curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [JM] Updating registry entries...")
         Try
+            ' A failure to write the files lands in the Catch too.
+            copyfiles()
+            curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [JM] Updating registry entries...")
             curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [JM] Please wait...")
             ' The value name is the product name and the data is instfl, so Windows starts the
             ' copied program at logon for this user only. A missing Run key makes OpenSubKey
             ' return Nothing and lands in the Catch.
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, instfl)
+            Using runkey As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runkey.SetValue(Application.ProductName, instfl)
+            End Using
             ' Fills the bar to its maximum, whatever value earlier steps left.
             ProgressBar1.Increment(ProgressBar1.Maximum - ProgressBar1.Value)
             curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [JM] Updating IST.")
@@ -67,14 +70,16 @@ Public Class setupz3
 
     Public Sub instEveryone()
         curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [LM] Copying installation files...")
-        copyfiles()
-        curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [LM] Updating Registry Entries...")
         Try
+            copyfiles()
+            curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [LM] Updating Registry Entries...")
             curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [LM] Please wait...")
             ' Same as instJustMe but under LocalMachine, which covers all users and needs
             ' administrator rights; without them the Catch shows the failure and returns to
             ' Setupz1.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, instfl)
+            Using runkey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runkey.SetValue(Application.ProductName, instfl)
+            End Using
             ProgressBar1.Increment(ProgressBar1.Maximum - ProgressBar1.Value)
             curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [LM] Updating IST...")
             My.Computer.FileSystem.WriteAllText(instdir + "\inst\ist.cgui", "LM", False)
@@ -109,8 +114,8 @@ Public Class setupz3
     Public Sub copyfiles()
         curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [CVI] Copying files now...")
         If My.Computer.FileSystem.DirectoryExists((instdir)) = True Then
-            ' This call is outside the Try here, so its exceptions reach the caller; in the Else
-            ' branch they are swallowed.
+            ' This call is outside the Try here, so its exceptions reach the caller, which shows
+            ' the failure; in the Else branch they are swallowed.
             createversioninfos()
             'Folder exists, it will create things inside the existing folder.
             Try

@@ -133,6 +133,9 @@ Public Class taskzlistv3
         End If
         Try
             ' A thread can be started only once, and a second Start throws into the catch below.
+            ' In the background, so that once suspended on closing it doesn't keep the program
+            ' running.
+            thread.IsBackground = True
             thread.Start()
         Catch ex As Exception
             unsignedAppCrashLog = ex.Message.ToString

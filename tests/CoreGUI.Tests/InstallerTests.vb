@@ -43,16 +43,29 @@ Public Class InstallerTests
         End Using
     End Sub
 
-    <Fact>
-    Sub UnknownInstallTypeStopsWithItsMessage()
+    ''' <summary>Shows setupz3 for the install type and gives the messages it showed.</summary>
+    Private Shared Function InstallMessages(type As String) As String()
         Using answers As New Dialogs(DialogResult.OK)
             Dim installing As setupz3 = My.MyProject.Forms.setupz3
-            installing.Tag = "someone"
+            installing.Tag = type
             installing.Show()
             WaitFor(Function() answers.Messages.Count > 0)
-            Assert.Equal({"Invalid installation type. Installation cannot continue."}, answers.Messages)
+            Return answers.Messages.ToArray
         End Using
+    End Function
+
+    <Fact>
+    Sub UnknownInstallTypeStopsWithItsMessage()
+        Assert.Equal({"Invalid installation type. Installation cannot continue."}, InstallMessages("someone"))
         Assert.False(My.Computer.FileSystem.DirectoryExists("c:\cgui"))
+    End Sub
+
+    <Fact>
+    Sub InstallThatCannotWriteItsFilesStopsWithItsMessage()
+        ' The folder exists, and a folder where the install date goes makes writing it fail.
+        My.Computer.FileSystem.CreateDirectory("c:\cgui")
+        My.Computer.FileSystem.CreateDirectory("c:\cgui\inst\id.cgui")
+        Assert.Equal({"Installation failed at IE:4."}, InstallMessages("justme"))
     End Sub
 
     <Fact>
