@@ -71,7 +71,7 @@ Partial Public Class CoreSettings
         Dim ny As Integer = My.Computer.Screen.Bounds.Height
         curres.Text = nw & "x" & ny
         GroupBox1.Text = "Current Primary Display Resolution on " & My.Computer.Screen.DeviceName.ToString
-        Dim testWin8 As Integer
+        Dim isServer As Integer
         Dim searcher As System.Management.ManagementObjectSearcher = _
             New System.Management.ManagementObjectSearcher("SELECT * FROM " & _
             "Win32_VideoController")
@@ -120,18 +120,18 @@ Partial Public Class CoreSettings
         thingstolookfor = "2012,2012r2,2016,2019,Microsoft Windows Server Standard,"
         itemlist = thingstolookfor.Split(",")
         ' Cleared on each entry so a previous result cannot carry over.
-        testWin8 = 0
+        isServer = 0
 
         For Each currentitem In itemlist
 
             ' Contains is case-sensitive, so "Microsoft Windows Server 2019 Standard" matches
             ' through "2019".
             If currentitem <> "" AndAlso TextBox1.Text.Contains(currentitem) Then
-                testWin8 = 1
+                isServer = 1
             End If
         Next
 
-        If testWin8 = 1 Then
+        If isServer = 1 Then
             GroupBox6.Show()
             GroupBox5.Visible = False
         Else
@@ -146,7 +146,7 @@ Partial Public Class CoreSettings
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button3.Click, Button22.Click, Button23.Click
+    Private Sub IpconfigButtons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, Button3.Click, Button22.Click, Button23.Click
         Try
             ' Flush DNS, Release IP, Renew IP and Register DNS each give their switch in the Tag.
             ' Process.Start returns without waiting, so the catch only sees failures to start
