@@ -24,7 +24,7 @@ Partial Class PackageInst
     Private Sub InitializeComponent()
         Me.InstallButton = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.PackageNAme = New System.Windows.Forms.Label()
+        Me.PackageName = New System.Windows.Forms.Label()
         Me.PackageVersion = New System.Windows.Forms.Label()
         Me.packageDesc = New System.Windows.Forms.TextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -54,15 +54,15 @@ Partial Class PackageInst
         Me.Button2.Text = "Cancel"
         Me.Button2.UseVisualStyleBackColor = True
         '
-        'PackageNAme
+        'PackageName
         '
-        Me.PackageNAme.AutoSize = True
-        Me.PackageNAme.Font = New System.Drawing.Font("Calibri", 18.0!)
-        Me.PackageNAme.Location = New System.Drawing.Point(83, 13)
-        Me.PackageNAme.Name = "PackageNAme"
-        Me.PackageNAme.Size = New System.Drawing.Size(151, 29)
-        Me.PackageNAme.TabIndex = 3
-        Me.PackageNAme.Text = "PackageName"
+        Me.PackageName.AutoSize = True
+        Me.PackageName.Font = New System.Drawing.Font("Calibri", 18.0!)
+        Me.PackageName.Location = New System.Drawing.Point(83, 13)
+        Me.PackageName.Name = "PackageName"
+        Me.PackageName.Size = New System.Drawing.Size(151, 29)
+        Me.PackageName.TabIndex = 3
+        Me.PackageName.Text = "PackageName"
         '
         'PackageVersion
         '
@@ -131,7 +131,7 @@ Partial Class PackageInst
         Me.ClientSize = New System.Drawing.Size(717, 487)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.PackageVersion)
-        Me.Controls.Add(Me.PackageNAme)
+        Me.Controls.Add(Me.PackageName)
         Me.Controls.Add(Me.PackageIcon)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.InstallButton)
@@ -149,7 +149,7 @@ Partial Class PackageInst
     Friend WithEvents InstallButton As Button
     Friend WithEvents Button2 As Button
     Friend WithEvents PackageIcon As PictureBox
-    Friend WithEvents PackageNAme As Label
+    Friend WithEvents PackageName As Label
     Friend WithEvents PackageVersion As Label
     Friend WithEvents packageDesc As TextBox
     Friend WithEvents GroupBox1 As GroupBox

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 Public Class PackageInst
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles packageDesc.TextChanged
+    Private Sub packageDesc_TextChanged(sender As Object, e As EventArgs) Handles packageDesc.TextChanged
 
     End Sub
 
@@ -15,7 +15,7 @@ Public Class PackageInst
         ElseIf Me.Tag = "instnoidea" Then
             InstallButton.Enabled = True
             PackageIcon.Image = My.Resources.noidea
-            PackageNAme.Text = "NoIdeaCLI"
+            PackageName.Text = "NoIdeaCLI"
             Dim verloc As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\curver.inf"
             Try
                 My.Computer.FileSystem.DeleteFile(verloc)
@@ -34,7 +34,7 @@ Public Class PackageInst
         ElseIf Me.Tag = "firefox" Then
             InstallButton.Enabled = True
             PackageIcon.Image = Nothing
-            PackageNAme.Text = "Mozilla FireFox"
+            PackageName.Text = "Mozilla FireFox"
 
 
             Try
@@ -48,7 +48,7 @@ Public Class PackageInst
         ElseIf Me.Tag = "chrome" Then
             InstallButton.Enabled = True
             PackageIcon.Image = Nothing
-            PackageNAme.Text = "Google Chrome"
+            PackageName.Text = "Google Chrome"
             Try
                 PackageVersion.Text = " Latest Version"
             Catch ex As Exception
@@ -61,7 +61,7 @@ Public Class PackageInst
             InstallButton.Enabled = False
 
             PackageIcon.Image = My.Resources.CobsWall
-            PackageNAme.Text = "Cob's block IP from RDP/FTP"
+            PackageName.Text = "Cob's block IP from RDP/FTP"
             PackageVersion.Text = "v1.0.5p"
             PackageSize.Text = "Download Size: ~5MB"
         Else
@@ -70,7 +70,7 @@ Public Class PackageInst
             Debug.WriteLine("[" & My.Application.Info.AssemblyName & "] Can't recognise that package...")
             InstallButton.Enabled = False
             PackageIcon.Image = My.Resources.redlight
-            PackageNAme.Text = "Unknown/Corrupt Package"
+            PackageName.Text = "Unknown/Corrupt Package"
             PackageVersion.Text = "V0.0.0"
             packageDesc.Text = "This is an unknown/corrupt package that cannot be regonised or installed. Please try redownloading the package, or check for Core-GUI Updates and run again."
             PackageSize.Text = "Download Size: 0KB"

@@ -20,14 +20,14 @@ Public Class PackageInstallerTests
         For Each known In {("firefox", "Mozilla FireFox", True), ("chrome", "Google Chrome", True), ("cbIPfRDP", "Cob's block IP from RDP/FTP", False)}
             Dim pi As New PackageInst With {.Tag = known.Item1}
             pi.Show()
-            Assert.Equal(known.Item2, pi.PackageNAme.Text)
+            Assert.Equal(known.Item2, pi.PackageName.Text)
             Assert.Equal(known.Item3, pi.InstallButton.Enabled)
         Next
         Using answers As New Dialogs(DialogResult.OK)
             Dim pi As New PackageInst With {.Tag = "nopackage"}
             pi.Show()
             Assert.Equal({"Package unreadable, corrupt or not compatible."}, answers.Messages)
-            Assert.Equal("Unknown/Corrupt Package", pi.PackageNAme.Text)
+            Assert.Equal("Unknown/Corrupt Package", pi.PackageName.Text)
             Assert.False(pi.InstallButton.Enabled)
         End Using
     End Sub

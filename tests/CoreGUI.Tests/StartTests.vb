@@ -10,7 +10,7 @@ Public Class StartTests
         main.Button2.PerformClick()
         Dim pi As PackageInst = Opened(Of PackageInst)()
         Assert.Equal("cbIPfRDP", pi.Tag)
-        Assert.Equal("Cob's block IP from RDP/FTP", pi.PackageNAme.Text)
+        Assert.Equal("Cob's block IP from RDP/FTP", pi.PackageName.Text)
     End Sub
 
     <Fact>
