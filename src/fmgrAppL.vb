@@ -27,16 +27,16 @@ Public Class fmgrAppL
 
                 'reads each .AppL file in database folder
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles("c:\cgui\cspp", FileIO.SearchOption.SearchTopLevelOnly, "*.AppL")
-                    Dim lines As String = foundFile
+                    Dim entry As String = foundFile
                     ' GetFiles returns full paths, so this strips the folder prefix, e.g.
                     ' "c:\cgui\cspp\Notepad.AppL" becomes "Notepad". The folder Replace is
                     ' case-sensitive, the extension one not, as Windows names.
-                    lines = lines.Replace(InstDir, vbNullString)
-                    lines = Replace(lines, ".AppL", vbNullString, Compare:=CompareMethod.Text)
+                    entry = entry.Replace(InstDir, vbNullString)
+                    entry = Replace(entry, ".AppL", vbNullString, Compare:=CompareMethod.Text)
 
 
                     'use the file name as ID and puts each into a datagridview line
-                    Me.DataGridView1.Rows.Insert(0, lines.ToString)
+                    Me.DataGridView1.Rows.Insert(0, entry.ToString)
                 Next
 
 
@@ -66,9 +66,9 @@ Public Class fmgrAppL
         Try
             ' The cell text is the file name without its extension, and the file's contents are
             ' the path handed to Process.Start.
-            Dim getTopic As String = My.Computer.FileSystem.ReadAllText(InstDir & Me.DataGridView1.CurrentCell.Value.ToString & ".appl")
+            Dim apppath As String = My.Computer.FileSystem.ReadAllText(InstDir & Me.DataGridView1.CurrentCell.Value.ToString & ".appl")
             Try
-                Process.Start(getTopic)
+                Process.Start(apppath)
             Catch ex As Exception
                 MsgBox("Unable to start the application.")
             End Try
@@ -105,12 +105,11 @@ Public Class fmgrAppL
             ' paired with line i of the paths. A shorter list throws, and the catch below ends the
             ' scan.
             For i = 0 To 11
-                Dim a As String = File.ReadAllLines("c:\cgui\inf\recsap.dll")(i).ToString
-                Dim c As Boolean = My.Computer.FileSystem.FileExists(a)
-                If c = True Then
-                    Dim b As String = File.ReadAllLines("c:\cgui\inf\recsnm.dll")(i).ToString
+                Dim apppath As String = File.ReadAllLines("c:\cgui\inf\recsap.dll")(i).ToString
+                If My.Computer.FileSystem.FileExists(apppath) Then
+                    Dim appname As String = File.ReadAllLines("c:\cgui\inf\recsnm.dll")(i).ToString
                     ' An existing entry with the same name is overwritten.
-                    My.Computer.FileSystem.WriteAllText("c:\cgui\cspp\" & b & ".AppL", a, False)
+                    My.Computer.FileSystem.WriteAllText("c:\cgui\cspp\" & appname & ".AppL", apppath, False)
                 End If
 
             Next

@@ -3,18 +3,18 @@ Public Class mnd
     Private Sub mnd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Opacity = Form1.appopacit
 
-        Dim sl = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
+        Dim alphabet = "a,b,c,d,e,f,g,h,i,j,k,l,m,n,o,p,q,r,s,t,u,v,w,x,y,z"
 
-        Dim storedWords() As String = sl.Split(","c)
+        Dim letters() As String = alphabet.Split(","c)
         System.Diagnostics.Debug.WriteLine("Detecting disks, A-Z...")
         ' A letter is offered only if its root directory does not exist.
-        For Each clr As String In storedWords
-            If My.Computer.FileSystem.DirectoryExists(clr + ":\") Then
+        For Each letter As String In letters
+            If My.Computer.FileSystem.DirectoryExists(letter + ":\") Then
                 'nothing.
             Else
-                SelectedDrive.Items.Add(clr + ":")
+                SelectedDrive.Items.Add(letter + ":")
             End If
-        Next clr
+        Next letter
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

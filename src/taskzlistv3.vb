@@ -93,13 +93,13 @@ Public Class taskzlistv3
     End Sub
     Public Sub taskzinit()
         If My.Computer.FileSystem.FileExists("c:\cgui\inf\tasklistz.dll") = True Then
-            Dim opd As String
+            Dim optionline As String
             Try
                 Dim Line As Integer = 0 'the # of the line -1 (since arrays start at 0)
                 ' Only the exact text "aot=false", in any case, leaves always-on-top off. Any
                 ' other first line, even a blank one, turns it on.
-                opd = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line).ToString
-                If opd.ToLower = "aot=false" Then
+                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line).ToString
+                If optionline.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
                     AlwaysOnTopToolStripMenuItem.Checked = True
@@ -108,8 +108,8 @@ Public Class taskzlistv3
                 Dim Line2 As Integer = 1 'the # of the line -1 (since arrays start at 0)
                 ' A file with one line throws here and lands in the catch, so XP mode stays off
                 ' and start-up carries on.
-                opd = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line2).ToString
-                If opd.ToLower = "uxpm=false" Then
+                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line2).ToString
+                If optionline.ToLower = "uxpm=false" Then
                 Else
                     XPModeForceUpdateMemoryToolStripMenuItem.Checked = True
                     UseXPmode = True
