@@ -70,7 +70,7 @@ Partial Public Class CoreSettings
         Dim nw As Integer = My.Computer.Screen.Bounds.Width
         Dim ny As Integer = My.Computer.Screen.Bounds.Height
         curres.Text = nw & "x" & ny
-        GroupBox1.Text = "Current Primary Display Resolution on " & My.Computer.Screen.DeviceName.ToString
+        GroupBox1.Text = "Current Primary Display Resolution on " & My.Computer.Screen.DeviceName
         Dim isServer As Integer
         Dim searcher As System.Management.ManagementObjectSearcher = _
             New System.Management.ManagementObjectSearcher("SELECT * FROM " & _
@@ -153,7 +153,7 @@ Partial Public Class CoreSettings
             ' ipconfig, not a failed command.
             Process.Start("ipconfig", sender.Tag)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -243,7 +243,7 @@ Partial Public Class CoreSettings
             Try
                 Process.Start("shutdown", sender.Tag)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub

@@ -2,7 +2,7 @@ Public Class FTS1
     Private Sub FTS1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BringToFront()
         Me.Location = New Point(0, 0)
-        Me.Size = New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
+        Me.Size = New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
         Me.Text = "CoreGUI | First Time Setup"
 
         Me.Timer1.Start()

@@ -91,47 +91,47 @@ skipparse:
                 Debug.WriteLine("[NetAdapters] Building database...")
                 ' The GigabitEthernet type wins over every description test below it.
                 If netInterface.NetworkInterfaceType = NetworkInterfaceType.GigabitEthernet Then
-                    Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Gigabit Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
+                    Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Gigabit Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
                 Else
                     ' Description tests run before the interface-type tests and stop at the first
                     ' match, so the more specific Realtek text must stay above the plain "Gigabit"
                     ' test, and a description containing both "Gigabit" and "VirtualBox" is
                     ' labelled Gigabit.
                     If netInterface.Description.Contains("Realtek PCIe GBE Family Controller") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Gigabit Ethernet Adapter (Realtek)", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Gigabit Ethernet Adapter (Realtek)", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("Microsoft Network Adapter Multiplexor Driver") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Microsoft Network Team Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Microsoft Network Team Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("ISATAP") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Virtual ISATAP/Tunnel Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Virtual ISATAP/Tunnel Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("IPoIB") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "IP over Infiniband Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "IP over Infiniband Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("Gigabit") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Gigabit Ethernet Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Gigabit Ethernet Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("VirtualBox") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "VirtualBox Virtual Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "VirtualBox Virtual Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("VMware") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "VMware Virtual Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "VMware Virtual Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("IBM USB Remote NDIS Network Device") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "IBM RAC Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "IBM RAC Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.Description.Contains("Microsoft Hyper-V Network Adapter") Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Hyper-V Virtual Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Hyper-V Virtual Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.Ethernet Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "10/100 Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "10/100 Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.Ethernet3Megabit Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "3Mbps Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "3Mbps Ethernet", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.FastEthernetFx Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "10/100 Ethernet over Fiber", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "10/100 Ethernet over Fiber", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.FastEthernetT Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "10/100 Ethernet Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "10/100 Ethernet Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.Wireless80211 Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "802.11 WiFi Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "802.11 WiFi Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.Fddi Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Fiber Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Fiber Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     ElseIf netInterface.NetworkInterfaceType = NetworkInterfaceType.Loopback Then
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Virtual Loopback Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Virtual Loopback Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     Else
                         Debug.WriteLine("[NetAdapters] Unknown adapter...")
-                        Me.DataGridView1.Rows.Insert(0, netInterface.Name.ToString, netInterface.Description.ToString, "Unknown Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
+                        Me.DataGridView1.Rows.Insert(0, netInterface.Name, netInterface.Description, "Unknown Network Adapter", nicspeed, netInterface.OperationalStatus.ToString, address)
                     End If
                 End If
             Next netInterface
@@ -143,7 +143,7 @@ skipparse:
             a.Tag = "Network Adapters"
             ' The message is appended after the crash form's existing text, with the window name
             ' as its tag.
-            a.TextBox1.Text = a.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message.ToString
+            a.TextBox1.Text = a.TextBox1.Text & Environment.NewLine & "NetAdapters (Network Adapters) crashed whilst refreshing at " & ex.Message
             a.Show()
         End Try
     End Sub

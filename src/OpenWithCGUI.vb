@@ -28,12 +28,12 @@ Public Class OpenWithCGUI
     End Sub
     Sub initAppEXE()
 
-        If My.Computer.FileSystem.DirectoryExists("c:\cgui\aps\" & ApplicationType.ToString) Then
+        If My.Computer.FileSystem.DirectoryExists("c:\cgui\aps\" & ApplicationType) Then
 
         Else
             ' A failed create is ignored so the form still loads.
             Try
-                My.Computer.FileSystem.CreateDirectory("c:\cgui\aps\" & ApplicationType.ToString)
+                My.Computer.FileSystem.CreateDirectory("c:\cgui\aps\" & ApplicationType)
             Catch ex As Exception
 
             End Try

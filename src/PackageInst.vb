@@ -114,13 +114,13 @@ Public Class PackageInst
                         Me.Close()
 
                     Catch ex As Exception
-                        MsgBox(ex.Message.ToString)
+                        MsgBox(ex.Message)
                     End Try
                 Else
                     MsgBox("Download failed.", MsgBoxStyle.Critical)
                 End If
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
         ElseIf Me.Tag = "firefox" Then
@@ -139,13 +139,13 @@ Public Class PackageInst
             Try
                 My.Computer.Network.DownloadFile(uri, setupdl)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
             If My.Computer.FileSystem.FileExists(setupdl) Then
                 Try
                     Process.Start(setupdl)
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString)
+                    MsgBox(ex.Message)
                 End Try
             Else
 
@@ -169,13 +169,13 @@ Public Class PackageInst
             Try
                 My.Computer.Network.DownloadFile(uri, setupdl)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
             If My.Computer.FileSystem.FileExists(setupdl) Then
                 Try
                     Process.Start(setupdl)
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString)
+                    MsgBox(ex.Message)
                 End Try
             Else
 

@@ -36,7 +36,7 @@ Public Class fmgrAppL
 
 
                     'use the file name as ID and puts each into a datagridview line
-                    Me.DataGridView1.Rows.Insert(0, entry.ToString)
+                    Me.DataGridView1.Rows.Insert(0, entry)
                 Next
 
 
@@ -105,9 +105,9 @@ Public Class fmgrAppL
             ' paired with line i of the paths. A shorter list throws, and the catch below ends the
             ' scan.
             For i = 0 To 11
-                Dim apppath As String = File.ReadAllLines("c:\cgui\inf\recsap.dll")(i).ToString
+                Dim apppath As String = File.ReadAllLines("c:\cgui\inf\recsap.dll")(i)
                 If My.Computer.FileSystem.FileExists(apppath) Then
-                    Dim appname As String = File.ReadAllLines("c:\cgui\inf\recsnm.dll")(i).ToString
+                    Dim appname As String = File.ReadAllLines("c:\cgui\inf\recsnm.dll")(i)
                     ' An existing entry with the same name is overwritten.
                     My.Computer.FileSystem.WriteAllText("c:\cgui\cspp\" & appname & ".AppL", apppath, False)
                 End If

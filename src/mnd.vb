@@ -69,7 +69,7 @@ Public Class mnd
     Private Sub SelectedDrive_TextChanged(sender As Object, e As EventArgs) Handles SelectedDrive.TextChanged
         'Checks if the text in SelectDrive group exists in the SelectDrive combobox's items, 
         'if not, displays a message and resets the combobox's field.
-        If SelectedDrive.Items.Contains(SelectedDrive.Text.ToString) Then
+        If SelectedDrive.Items.Contains(SelectedDrive.Text) Then
 
         Else
             MsgBox("Invalid drive specification")

@@ -113,27 +113,27 @@ Public Class setupz3
     End Sub
     Public Sub copyfiles()
         curinstprogress.AppendText(System.Environment.NewLine + "[CGUI] [SetupZ3] [CVI] Copying files now...")
-        If My.Computer.FileSystem.DirectoryExists((instdir)) = True Then
+        If My.Computer.FileSystem.DirectoryExists(instdir) = True Then
             ' This call is outside the Try here, so its exceptions reach the caller, which shows
             ' the failure; in the Else branch they are swallowed.
             createversioninfos()
             'Folder exists, it will create things inside the existing folder.
             Try
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\info"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\warn"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\error"))
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\info")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\warn")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\error")
             Catch ex As Exception
 
             End Try
         Else
             'folder doesnt exist, create folers.
             Try
-                My.Computer.FileSystem.CreateDirectory((instdir))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\info"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\warn"))
-                My.Computer.FileSystem.CreateDirectory((instdir + "\events\error"))
+                My.Computer.FileSystem.CreateDirectory(instdir)
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\info")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\warn")
+                My.Computer.FileSystem.CreateDirectory(instdir + "\events\error")
                 createversioninfos()
             Catch ex As Exception
 
@@ -144,9 +144,9 @@ Public Class setupz3
         ProgressBar1.Increment(10)
         ' The old copy is deleted first; a failed delete is ignored because CopyFile below
         ' overwrites anyway.
-        If My.Computer.FileSystem.FileExists((instfl)) = True Then
+        If My.Computer.FileSystem.FileExists(instfl) = True Then
             Try
-                My.Computer.FileSystem.DeleteFile((instfl))
+                My.Computer.FileSystem.DeleteFile(instfl)
             Catch ex As Exception
 
             End Try
@@ -159,7 +159,7 @@ Public Class setupz3
         Try
             ' Copies this running executable itself; errors are ignored, so the install continues
             ' even without the copy.
-            My.Computer.FileSystem.CopyFile((Application.ExecutablePath), (instfl), True)
+            My.Computer.FileSystem.CopyFile(Application.ExecutablePath, instfl, True)
         Catch ex As Exception
 
         End Try

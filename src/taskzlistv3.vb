@@ -14,7 +14,7 @@ Public Class taskzlistv3
     Public Sub unsignedCrash()
         ' The crash window appears only when the version text contains "dev unsigned". Otherwise
         ' the exception message is stored in unsignedAppCrashLog and nothing is shown.
-        If Form1.appver.ToString.Contains("dev unsigned") = True Then
+        If Form1.appver.Contains("dev unsigned") = True Then
             Dim ACR As New AppCrash
             ACR.Tag = UnsignedAppCrashTag
             ACR.TextBox1.Text = unsignedAppCrashLog
@@ -35,15 +35,15 @@ Public Class taskzlistv3
                 Dim uprocs As String = My.Computer.FileSystem.ReadAllText("c:\cgui\CGSYSPROC.gui")
                 ' This is a case-insensitive substring test on the whole file text, so a process
                 ' whose name appears anywhere in the file is hidden.
-                If uprocs.ToLower.Contains(myProcess.ProcessName.ToString.ToLower) Then
+                If uprocs.ToLower.Contains(myProcess.ProcessName.ToLower) Then
                 Else
                     ' Rows go in at index 0 and this list is never sorted, so it shows processes
                     ' in reverse enumeration order.
-                    UoProc.Rows.Insert(0, New Object() {myProcess.ProcessName.ToString, myProcess.Id.ToString})
+                    UoProc.Rows.Insert(0, New Object() {myProcess.ProcessName, myProcess.Id.ToString})
                 End If
             Else
             End If
-            DataGridView1.Rows.Insert(0, New Object() {myProcess.ProcessName.ToString, myProcess.Id.ToString})
+            DataGridView1.Rows.Insert(0, New Object() {myProcess.ProcessName, myProcess.Id.ToString})
             Counter += 1
         Next
         DataGridView1.Sort(DataGridView1.Columns.Item(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -62,7 +62,7 @@ Public Class taskzlistv3
             Try
                 Label11.Text = "Cores per Processor: " & proc("NumberOfCores").ToString
             Catch ex As Exception
-                unsignedAppCrashLog = ex.Message.ToString
+                unsignedAppCrashLog = ex.Message
                 unsignedCrash()
             End Try
 
@@ -74,7 +74,7 @@ Public Class taskzlistv3
             Try
                 Label10.Text = "Physical Processors: " & sys("NumberOfProcessors").ToString
             Catch ex As Exception
-                unsignedAppCrashLog = ex.Message.ToString
+                unsignedAppCrashLog = ex.Message
                 unsignedCrash()
             End Try
         Next
@@ -98,7 +98,7 @@ Public Class taskzlistv3
                 Dim Line As Integer = 0 'the # of the line -1 (since arrays start at 0)
                 ' Only the exact text "aot=false", in any case, leaves always-on-top off. Any
                 ' other first line, even a blank one, turns it on.
-                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line).ToString
+                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line)
                 If optionline.ToLower = "aot=false" Then
                 Else
                     Me.TopMost = True
@@ -108,14 +108,14 @@ Public Class taskzlistv3
                 Dim Line2 As Integer = 1 'the # of the line -1 (since arrays start at 0)
                 ' A file with one line throws here and lands in the catch, so XP mode stays off
                 ' and start-up carries on.
-                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line2).ToString
+                optionline = File.ReadAllLines("c:\cgui\inf\tasklistz.dll").ElementAt(Line2)
                 If optionline.ToLower = "uxpm=false" Then
                 Else
                     XPModeForceUpdateMemoryToolStripMenuItem.Checked = True
                     UseXPmode = True
                 End If
             Catch ex As Exception
-                unsignedAppCrashLog = ex.Message.ToString
+                unsignedAppCrashLog = ex.Message
                 unsignedCrash()
             End Try
         Else
@@ -127,7 +127,7 @@ Public Class taskzlistv3
                 taskzinit()
                 Exit Sub
             Catch ex As Exception
-                unsignedAppCrashLog = ex.Message.ToString
+                unsignedAppCrashLog = ex.Message
                 unsignedCrash()
             End Try
         End If
@@ -138,7 +138,7 @@ Public Class taskzlistv3
             thread.IsBackground = True
             thread.Start()
         Catch ex As Exception
-            unsignedAppCrashLog = ex.Message.ToString
+            unsignedAppCrashLog = ex.Message
             unsignedCrash()
         End Try
         If My.Computer.FileSystem.FileExists("c:\cgui\CGSYSPROC.gui") = True Then
@@ -185,8 +185,6 @@ Public Class taskzlistv3
                 totalram = totalram / 1024
                 workingoutram = workingoutram / 1024
                 Dim GBmode As Integer = totalram
-                totalram = Convert.ToInt32(totalram)
-                workingoutram = Convert.ToInt32(workingoutram)
                 freerambar.Maximum = totalram
                 freerambar.Value = (totalram - workingoutram)
                 Try
@@ -194,7 +192,7 @@ Public Class taskzlistv3
                     ' above.
                     freerambartext.Text = freerambartext.Text & Environment.NewLine & GBmode - workingoutram & "GB / " & totalram & "GB"
                 Catch ex As Exception
-                    unsignedAppCrashLog = ex.Message.ToString
+                    unsignedAppCrashLog = ex.Message
                     unsignedCrash()
                 End Try
             End If
@@ -207,13 +205,13 @@ Public Class taskzlistv3
             Try
                 ' When the count passes the maximum, only the maximum grows this tick and the
                 ' value catches up on the next one. The designer starts it at 50.
-                If Counter > ProgressBar1.Maximum = True Then
+                If Counter > ProgressBar1.Maximum Then
                     ProgressBar1.Maximum = Counter
                 Else
                     ProgressBar1.Value = Counter
                 End If
             Catch ex As Exception
-                unsignedAppCrashLog = ex.Message.ToString
+                unsignedAppCrashLog = ex.Message
                 unsignedCrash()
             End Try
 
@@ -245,7 +243,7 @@ Public Class taskzlistv3
             Else
             End If
         Catch ex As Exception
-            unsignedAppCrashLog = ex.Message.ToString
+            unsignedAppCrashLog = ex.Message
             unsignedCrash()
             If AntiCrashSystem = 0 Then
                 AntiCrashSystem = 1
@@ -255,7 +253,7 @@ Public Class taskzlistv3
                 frb.Stop()
                 Dim CRASH As New AppCrash
                 CRASH.Label1.Text = CRASH.Label1.Text.Replace("APPNAME", "Task Manager")
-                CRASH.TextBox1.AppendText(Environment.NewLine & ex.Message.ToString & Environment.NewLine & "Task manager will continue to work with limited functionality.")
+                CRASH.TextBox1.AppendText(Environment.NewLine & ex.Message & Environment.NewLine & "Task manager will continue to work with limited functionality.")
                 CRASH.ShowDialog()
 
             End If
@@ -276,18 +274,18 @@ Public Class taskzlistv3
                         curcpuspeed = "CPU Speed: " & processor.CurrentClockSpeed.ToString & " Mhz"
                     Next processor
                 Catch ex As Exception
-                    unsignedAppCrashLog = ex.Message.ToString
+                    unsignedAppCrashLog = ex.Message
                     unsignedCrash()
                 End Try
             End While
         Catch ex As Exception
             ' A thread abort is matched by its message text and ignored. Any other error shows the
             ' crash dialog and closes the form.
-            If ex.Message.ToString.ToLower = "thread was being aborted.".ToLower Then
+            If ex.Message.ToLower = "thread was being aborted." Then
             Else
                 Dim CRASH As New AppCrash
                 CRASH.Label1.Text = CRASH.Label1.Text.Replace("APPNAME", "Task Manager")
-                CRASH.TextBox1.AppendText(Environment.NewLine & ex.Message.ToString)
+                CRASH.TextBox1.AppendText(Environment.NewLine & ex.Message)
                 CRASH.ShowDialog()
                 Me.Close()
             End If
@@ -400,7 +398,7 @@ Public Class taskzlistv3
             My.Computer.FileSystem.WriteAllText(instdir & "\CGSYSPROC.gui", My.Resources.CGSYSPROC, False)
             MsgBox("Update complete. Please reload task manager for changes to take effect.", MsgBoxStyle.Information)
         Catch ex As Exception
-            unsignedAppCrashLog = ex.Message.ToString
+            unsignedAppCrashLog = ex.Message
             unsignedCrash()
             MsgBox("Failed to update UserProcessiz file. It might be in use.", MsgBoxStyle.Critical)
         End Try
@@ -417,7 +415,7 @@ Public Class taskzlistv3
     Private Sub sset_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sset.Tick
         If TabControl1.SelectedTab Is TabPage2 Then
             ' The CPU tab gets a fixed 580 by 615 window, and every other tab uses MaximumSize.
-            Me.Size = New Point(500 + 80, 535 + 80)
+            Me.Size = New Size(500 + 80, 535 + 80)
         Else
             Me.Size = Me.MaximumSize
         End If
