@@ -67,16 +67,13 @@ Partial Public Class CoreSettings
 
         ' Bounds is the whole primary screen in pixels, including the taskbar, shown as for
         ' example "1920x1080".
-        Dim nw As Integer = My.Computer.Screen.Bounds.Width
-        Dim ny As Integer = My.Computer.Screen.Bounds.Height
-        curres.Text = nw & "x" & ny
+        curres.Text = My.Computer.Screen.Bounds.Width & "x" & My.Computer.Screen.Bounds.Height
         GroupBox1.Text = "Current Primary Display Resolution on " & My.Computer.Screen.DeviceName
         Dim isServer As Integer
         Dim searcher As System.Management.ManagementObjectSearcher = _
             New System.Management.ManagementObjectSearcher("SELECT * FROM " & _
             "Win32_VideoController")
         Dim info As System.Management.ManagementBaseObject
-        Dim disp As String = Nothing
         Dim thingstolookfor, currentitem As String
         Dim itemlist As String()
         ' Resetting the heading first keeps the adapter list from growing each time the tab is
@@ -84,13 +81,6 @@ Partial Public Class CoreSettings
         disapt.Text = "Currently installed display adapters"
 
         For Each info In searcher.Get
-
-            If disp = Nothing Then
-                disp = info("name").ToString
-            Else
-                disp = disp & ", " & info("name").ToString
-            End If
-
 
             disapt.Text = disapt.Text & Environment.NewLine & info("name").ToString
             ' One dot per adapter in the log marks progress.

@@ -10,9 +10,7 @@ Public Class NetAdapters
             ' The file text must convert to a Double, or the empty Catch leaves the designer
             ' opacity in place; Form1.appopacit is used only when the file is absent.
             If My.Computer.FileSystem.FileExists("c:\cgui\inf\f1ops.dll") Then
-                Dim srcop As Double
-                srcop = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\f1ops.dll")
-                Me.Opacity = srcop
+                Me.Opacity = My.Computer.FileSystem.ReadAllText("c:\cgui\inf\f1ops.dll")
             Else
                 Me.Opacity = Form1.appopacit
             End If

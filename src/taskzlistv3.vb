@@ -184,13 +184,12 @@ Public Class taskzlistv3
                 ' free becomes 3, so the bar reads 5 of 8.
                 totalram = totalram / 1024
                 workingoutram = workingoutram / 1024
-                Dim GBmode As Integer = totalram
                 freerambar.Maximum = totalram
                 freerambar.Value = (totalram - workingoutram)
                 Try
                     ' Subtraction binds tighter than &, so this prints "5GB / 8GB" for the example
                     ' above.
-                    freerambartext.Text = freerambartext.Text & Environment.NewLine & GBmode - workingoutram & "GB / " & totalram & "GB"
+                    freerambartext.Text = freerambartext.Text & Environment.NewLine & totalram - workingoutram & "GB / " & totalram & "GB"
                 Catch ex As Exception
                     unsignedAppCrashLog = ex.Message
                     unsignedCrash()
